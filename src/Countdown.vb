@@ -81,13 +81,13 @@ Public Class Countdown
         StoredFGColor = SettingsRow.SetColour
         ChosenNoise = SettingsRow.SetAlmSound
         If ChosenNoise = "default" Then
-            noise = Path.GetDirectoryName(Assembly.GetExecutingAssembly().GetName().CodeBase)
+            noise = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location)
             noisefile = noise + "\Resources\Alarm.wav"
         Else
             If File.Exists(ChosenNoise) Then
                 noisefile = ChosenNoise
             Else
-                noise = Path.GetDirectoryName(Assembly.GetExecutingAssembly().GetName().CodeBase)
+                noise = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location)
                 noisefile = noise + "\Resources\Alarm.wav"
             End If
         End If
@@ -386,7 +386,7 @@ Public Class Countdown
             End If
         ElseIf SOUNDENABLED = True And SOUNDFILE = "default" Then ''this code loops the current default sound file.
             PlayerStatus = "PLAYING"
-            noise = Path.GetDirectoryName(Assembly.GetExecutingAssembly().GetName().CodeBase)
+            noise = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location)
             noisefile = noise + "\Resources\Alarm.wav"
             SOUNDFILE = noisefile
             TEMPSOUNDVAL = SOUNDFILE

@@ -6,7 +6,7 @@ Imports System.IO
 Public Class NewClock
     Private PROGVERSION As String = "v1.5.0.3"
     'Declare as globals
-    Dim FullAppName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
+    Dim FullAppName As String = System.Reflection.Assembly.GetExecutingAssembly().Location
     Dim AppPathOnly As String = System.IO.Path.GetDirectoryName(FullAppName)
     Dim SetID As BindingManagerBase
     Dim SettingsRow As RockClockDatabase1DataSet.RCSettingsRow
@@ -80,7 +80,7 @@ Public Class NewClock
     ''' <summary>
     ''' vbNullString is passed for the state name, so the StateFlags value selects the power state.
     ''' </summary>
-    Public Declare Function SetSystemPowerState Lib "Coredll" (ByRef psState As String, ByVal StateFlags As Int32, ByVal Options As Int32) As Int32
+    Public Declare Function SetSystemPowerState Lib "Coredll" (<MarshalAs(UnmanagedType.LPWStr)> ByVal psState As String, ByVal StateFlags As Int32, ByVal Options As Int32) As Int32
     Public Declare Function SipShowIM Lib "coredll.dll" (ByVal dwFlag As Integer) As Boolean
 
     Public Sub ForcePower()
@@ -432,16 +432,16 @@ Public Class NewClock
     Private Sub UpdateBellGFX()
         If Alarm1Acti = 1 Or Alarm2Acti = 1 Or Alarm3Acti = 1 Or Alarm4Acti = 1 Then
             If StoredFGColor = 1 Then
-                BellBox1.Image = My.Resources.belvitroorange
-                LBellBox1.Image = My.Resources.belvitroorange
+                BellBox1.Image = My.Resources.headloaforange
+                LBellBox1.Image = My.Resources.headloaforange
             End If
             If StoredFGColor = 2 Then
                 BellBox1.Image = My.Resources.greensetalm
                 LBellBox1.Image = My.Resources.greensetalm
             End If
             If StoredFGColor = 3 Then
-                BellBox1.Image = My.Resources.belvitrocyan
-                LBellBox1.Image = My.Resources.belvitrocyan
+                BellBox1.Image = My.Resources.headloafcyan
+                LBellBox1.Image = My.Resources.headloafcyan
             End If
         Else
             BellBox1.Visible = False
@@ -730,7 +730,7 @@ Public Class NewClock
             End If
         ElseIf SOUNDENABLED = True And SOUNDFILE = "default" Then
             PlayerStatus = "PLAYING"
-            noise = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+            noise = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
             ' "default" plays Resources\Alarm.wav from the folder holding the executable.
             noisefile = noise & "\Resources\Alarm.wav"
             SOUNDFILE = noisefile
@@ -879,7 +879,7 @@ Public Class NewClock
         NewClockFont = "\Windows\fonts\Aftershock.ttf"
 
         Dim NewClock As String
-        NewClock = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        NewClock = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         Dim NewClockRes As String
         NewClockRes = NewClock & "\Resources\Aftershock.ttf"
@@ -888,7 +888,7 @@ Public Class NewClock
         NewClockFont2 = "\Windows\fonts\AftershockCond.ttf"
 
         Dim NewClock2 As String
-        NewClock2 = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        NewClock2 = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         Dim NewClockRes2 As String
         NewClockRes2 = NewClock2 & "\Resources\AftershockCond.ttf"

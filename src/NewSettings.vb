@@ -561,7 +561,7 @@ Partial Public Class NewSettings
                 sndplayer.Play()
             Else
                 P5L2.Text = "default"
-                sndplayer = New System.Media.SoundPlayer(IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase) & "\Resources\Alarm.wav")
+                sndplayer = New System.Media.SoundPlayer(IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\Resources\Alarm.wav")
                 sndplayer.Play()
             End If
         End If
