@@ -254,6 +254,9 @@ Public Class Countdown
             Countdowntimer1.Interval = 10
             Countdowntimer1.Enabled = True
             CFormTimer1.Enabled = False
+            HoursBox1.Enabled = False
+            MinutesBox1.Enabled = False
+            SecondsBox1.Enabled = False
         Else
 
             Countdowntimer1.Enabled = False
@@ -304,10 +307,8 @@ Public Class Countdown
         SortButtonGfx()
         NewClock.ForcePower()
         CPanel1.Hide()
-        ' This passes ChosenNoise, not noisefile. A custom path that no longer exists plays
-        ' nothing, and PlayerStatus stays "Idle". CANCELBUTTON is False, so only the OK button,
-        ' DIARESULT2, can close this alert.
-        CustomDialogue(Color.Red, Color.Yellow, True, "Countdown Alert", "ZERO", "LARGE", "", True, False, True, ChosenNoise, True, "Countdown")
+        ' CANCELBUTTON is False, so only the OK button, DIARESULT2, can close this alert.
+        CustomDialogue(Color.Red, Color.Yellow, True, "Countdown Alert", "ZERO", "LARGE", "", True, False, True, noisefile, True, "Countdown")
     End Sub
     ''The Reset button for the countdown clock
     Private Sub CResetButton1_Click(sender As System.Object, e As System.EventArgs) Handles CResetButton1.Click
@@ -323,6 +324,7 @@ Public Class Countdown
         HoursBox1.Enabled = True
         MinutesBox1.Enabled = True
         SecondsBox1.Enabled = True
+        CFormTimer1.Enabled = True
         SortCounterNumbers()
         SortButtonGfx()
     End Sub
@@ -491,11 +493,9 @@ Public Class Countdown
         End If
     End Sub
 
-    ''' <summary>
-    ''' CFormTimer1 is not turned back on here.
-    ''' </summary>
     Sub DIACLOSE() ''CLOSES THE DIALOGUE BOX
         DIATimer2.Enabled = False
+        CFormTimer1.Enabled = True
         MenuItem1.Enabled = True
         DIPANEL.Visible = False
     End Sub

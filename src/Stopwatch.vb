@@ -56,9 +56,9 @@ Public Class Stopwatch
     ''' </summary>
     Private Sub Stopwatch1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Stopwatch1.Tick
         ' Each wrap check runs before the labels are written, so no unit ever shows its limit. The
-        ' hundredths show 00 to 98 and roll over on the 99th tick, so one shown second is 99
-        ' ticks, about 990 ms at a 10 ms interval. Hours never wrap and grow past two digits.
-        If tots = 99 Then
+        ' hundredths show 00 to 99 and roll over on the 100th tick, so one shown second is 100
+        ' ticks, one second at a 10 ms interval. Hours never wrap and grow past two digits.
+        If tots = 100 Then
             tots = 0
             totseconds = totseconds + 1
         End If
@@ -82,7 +82,7 @@ Public Class Stopwatch
     ''' Drives the current lap. Same rollover as the total, and the lap button zeroes it.
     ''' </summary>
     Private Sub Stopwatch2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Stopwatch2.Tick
-        If ts = 99 Then
+        If ts = 100 Then
             ts = 0
             seconds = seconds + 1
         End If
