@@ -894,8 +894,8 @@ Public Class NewClock
         NewClockRes2 = NewClock2 & "\Resources\AftershockCond.ttf"
         If Not File.Exists(NewClockFont) Or Not File.Exists(NewClockFont2) Then
             If File.Exists(NewClockRes) And File.Exists(NewClockRes2) Then
-                File.Copy(NewClockRes, NewClockFont)
-                File.Copy(NewClockRes2, NewClockFont2)
+                File.Copy(NewClockRes, NewClockFont, True)
+                File.Copy(NewClockRes2, NewClockFont2, True)
                 MsgBox("Required fonts have been installed please restart the application")
                 RockClockDatabase1DataSet.Dispose()
                 Application.Exit()
