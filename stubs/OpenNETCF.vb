@@ -11,6 +11,8 @@ Namespace OpenNETCF.WindowsCE
     ''' unless OneShot. Disabling it stops it. Tick is raised on a thread-pool thread.
     ''' </summary>
     Public Class LargeIntervalTimer
+        ' Keeps enabled timers reachable, so that a timer held only in a local still fires.
+        Private Shared ReadOnly Running As New List(Of LargeIntervalTimer)()
         Private _timer As Timer
         Private _enabled As Boolean
 
@@ -28,6 +30,10 @@ Namespace OpenNETCF.WindowsCE
                 If _timer IsNot Nothing Then _timer.Dispose()
                 _timer = Nothing
                 _enabled = value
+                SyncLock Running
+                    Running.Remove(Me)
+                    If value Then Running.Add(Me)
+                End SyncLock
                 If value Then
                     Dim due As TimeSpan = FirstEventTime - Now
                     If due < TimeSpan.Zero Then due = TimeSpan.Zero

@@ -66,20 +66,22 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>
-    ''' Answers the next message box shown on this thread, as a person would click its button.
+    ''' Answers the next form that match picks out, as a person would, once this thread's next
+    ''' modal dialog shows it.
     ''' </summary>
-    Protected Shared Sub AnswerMessageBox(answer As DialogResult)
+    Protected Shared Sub Answer(match As Func(Of Form, Boolean), answer As Action(Of Form))
         Dim timer As New Timer() With {.Interval = 200}
         AddHandler timer.Tick, Sub()
-                                   For Each form As Form In Application.OpenForms
-                                       If form.GetType().Name.Contains("MessageBox") Then
-                                           timer.Dispose()
-                                           form.DialogResult = answer
-                                           Exit For
-                                       End If
-                                   Next
+                                   Dim form As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(match)
+                                   If form Is Nothing Then Exit Sub
+                                   timer.Dispose()
+                                   answer(form)
                                End Sub
         timer.Start()
+    End Sub
+
+    Protected Shared Sub AnswerMessageBox(result As DialogResult)
+        Answer(Function(form) form.GetType().Name.Contains("MessageBox"), Sub(form) form.DialogResult = result)
     End Sub
 
     ''' <summary>

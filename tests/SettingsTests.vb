@@ -83,18 +83,11 @@ Public Class SettingsTests
 
     ''' <summary>Types a file name into the next file dialog and clicks Open.</summary>
     Private Shared Sub AnswerFileDialog(file As String)
-        Dim timer As New Timer() With {.Interval = 300}
-        AddHandler timer.Tick, Sub()
-                                   For Each form As Form In Application.OpenForms
-                                       If form.Text = "Open" Then
-                                           timer.Dispose()
-                                           form.Controls.OfType(Of ComboBox)().First(Function(box) box.Text = "").Text = file
-                                           form.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open").PerformClick()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
+        Answer(Function(form) form.Text = "Open",
+               Sub(form)
+                   form.Controls.OfType(Of ComboBox)().First(Function(box) box.Text = "").Text = file
+                   form.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open").PerformClick()
+               End Sub)
     End Sub
 
     <Fact>
