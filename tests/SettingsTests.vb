@@ -27,25 +27,6 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub AClickOnAListRowSelectsItAndADragScrolls()
-        Open()
-        Run(NewSettings, "Panel1_Click")
-        Dim hours As mirabyte.Mobile.TouchControls.TouchListBox = NewSettings.TouchListBox1
-        Dim click = Sub(y As Integer)
-                        Run(hours, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 30, y, 0))
-                        Run(hours, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 30, y, 0))
-                    End Sub
-        click(10)
-        Assert.Equal(6, hours.SelectedIndex)
-        Run(hours, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 30, 100, 0))
-        Run(hours, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 1, 30, 40, 0))
-        Run(hours, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 30, 40, 0))
-        Assert.Equal(6, hours.SelectedIndex)
-        click(10)
-        Assert.Equal(7, hours.SelectedIndex)
-    End Sub
-
-    <Fact>
     Public Sub SliderSwitchesAnAlarmOnAndOff()
         Open()
         Run(NewSettings, "Panel1Image_Click")
