@@ -142,7 +142,8 @@ Public Class NewClock
     End Sub
 
     ''' <summary>
-    ''' CheckFonts runs first because it may exit the application before any data is read.
+    ''' CheckFonts runs first; when it installs the fonts or finds one missing, the application ends
+    ''' once Load has returned.
     ''' SETTINGSCHANGED is set to 1 so the first RunOthers call reloads settings, computes
     ''' EarliestAlarm and arms the wake timer. SipShowIM(0) hides the input panel.
     ''' </summary>
@@ -898,11 +899,11 @@ Public Class NewClock
                 File.Copy(NewClockRes2, NewClockFont2, True)
                 MsgBox("Required fonts have been installed please restart the application")
                 RockClockDatabase1DataSet.Dispose()
-                Application.Exit()
+                BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
             Else
                 MsgBox("A required file is missing!")
                 RockClockDatabase1DataSet.Dispose()
-                Application.Exit()
+                BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
             End If
         End If
     End Sub
