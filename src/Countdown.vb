@@ -318,6 +318,7 @@ Public Class Countdown
         seconds = 0
         ' ts must be zeroed here because SortCounterNumbers only sets hours, minutes and seconds.
         ts = 0
+        CTSBOX.Text = ":00"
         HoursBox1.SelectedIndex = 0
         MinutesBox1.SelectedIndex = 0
         SecondsBox1.SelectedIndex = 0

@@ -135,7 +135,7 @@ Public Class CountdownTests
         Run(Countdown, "CSSButton_Click")
         Tick(10)
         Run(Countdown, "CResetButton1_Click")
-        Assert.Equal("00:00:00", Countdown.CHourBox.Text & Countdown.CMinBox.Text & Countdown.CSecondsBox.Text)
+        Assert.Equal("00:00:00:00", Shown())
         Pick(0, 1, 0)
         Run(Countdown, "CSSButton_Click")
         Assert.False(Countdown.DIPANEL.Visible)
