@@ -399,12 +399,12 @@ Partial Public Class NewSettings
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Panel1.Focus()
+        ContentPanel.ScrollControlIntoView(Panel1)
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ' Panel6 is the last visible row on both pages, just as Button5 focuses the first.
-        If SETTINGSPAGE = 1 Then Panel6.Focus()
-        If SETTINGSPAGE = 2 Then Panel6.Focus()
+        ' Panel6 is the last visible row on both pages, just as Button5 scrolls to the first.
+        If SETTINGSPAGE = 1 Then ContentPanel.ScrollControlIntoView(Panel6)
+        If SETTINGSPAGE = 2 Then ContentPanel.ScrollControlIntoView(Panel6)
     End Sub
 #End Region
 

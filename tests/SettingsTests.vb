@@ -125,4 +125,14 @@ Public Class SettingsTests
         Next
         Assert.Equal(1, Settings().SetColour)
     End Sub
+
+    <Fact>
+    Public Sub DownShowsTheLastRowAndUpTheFirst()
+        Open()
+        Run(NewSettings, "Button6_Click")
+        Assert.True(NewSettings.ContentPanel.AutoScrollPosition.Y < 0)
+        Assert.True(NewSettings.ContentPanel.ClientRectangle.Contains(NewSettings.Panel6.Bounds))
+        Run(NewSettings, "Button5_Click")
+        Assert.Equal(0, NewSettings.ContentPanel.AutoScrollPosition.Y)
+    End Sub
 End Class
