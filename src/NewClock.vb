@@ -223,7 +223,7 @@ Public Class NewClock
                     SOUNDED = 1
                     ' Format(15, ":00") yields ":15", so hour 6 and minute 15 become "06:15".
                     Dim TempAlarmString As String = Format(EarliestAlarm.Hour, "00") & Format(EarliestAlarm.Minute, ":00")
-                    CustomDialogue(Color.Red, Color.Yellow, True, SetEarliestName, TempAlarmString, "LARGE", "<- " & SnoozeMin & " Minute Snooze", True, True, True, ChosenNoise, True, "Alarm")
+                    CustomDialogue(Color.Red, Color.Yellow, True, SetEarliestName, TempAlarmString, "LARGE", "<- " & SnoozeMin & " Minute Snooze", True, True, True, If(File.Exists(ChosenNoise), ChosenNoise, "default"), True, "Alarm")
                 End If
             End If
         End If

@@ -84,6 +84,7 @@ Public Class ClockTests
 
     <Fact>
     Public Sub AlarmFiresAtItsMinuteAndOkMovesItToTomorrow()
+        SaveSetting("SetAlmSound", "/gone/Chime.wav")
         NewClock.Show()
         Do While Now.Second < 2 Or Now.Second > 6
             Threading.Thread.Sleep(100)
