@@ -106,7 +106,7 @@ Partial Public Class NewSettings
     ''' On every tick this re-centres an open dialog and, on screens wider than 230 pixels, sizes
     ''' the up and down buttons in landscape. For a 320 pixel landscape width with four 60 pixel
     ''' buttons, each side button gets (320 - 240) / 2 = 40. At 230 or narrower, Button5 and Button6
-    ''' are left as they are.
+    ''' are left as they are. Both stay hidden while the keyboard is shown.
     ''' </summary>
     Private Sub ButtonRotation() Handles SFormTimer1.Tick 'SET BUTTON SIZE BASED ON SCREEN SIZE + TIMER USED TO PREVENT FALLOUT FROM SETTINGS <<<<<<<<<<<<<<<
         Dim BUTTONSIZEBASE As Integer
@@ -121,9 +121,9 @@ Partial Public Class NewSettings
                 BUTTONSIZEBASE = (Screen.PrimaryScreen.Bounds.Width - (Button1.Width + Button2.Width + Button3.Width + Button4.Width)) / 2
                 Button5.Width = BUTTONSIZEBASE
                 Button6.Width = BUTTONSIZEBASE
-                Button5.Visible = True
+                Button5.Visible = (SHOWSIP = 0)
                 Button5.Image = My.Resources.NSUp
-                Button6.Visible = True
+                Button6.Visible = (SHOWSIP = 0)
                 Button6.Image = My.Resources.NSDown
             Else
                 Button5.Visible = False
@@ -552,7 +552,7 @@ Partial Public Class NewSettings
         If SETTINGSPAGE = 1 Then 'PAGE ONE (AND ONLY ALARM PAGE)
             ' Reloads first so the sound played is the one stored, not a stale path.
             RefreshDataBase()
-            Dim sndplayer As New System.Media.SoundPlayer
+            Dim sndplayer As System.Media.SoundPlayer
             ' A missing file, including the word "default", falls back to Resources\Alarm.wav in
             ' the folder of the running assembly. Only the label is reset; the stored value is not
             ' changed.
