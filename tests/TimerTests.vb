@@ -159,6 +159,10 @@ Public Class CountdownTests
         Countdown.DIATicker()
         Assert.False(Countdown.DIPANEL.Visible)
         Assert.True(Countdown.CPanel1.Visible And Countdown.HoursBox1.Enabled And Countdown.CFormTimer1.Enabled)
+        Pick(0, 0, 2)
+        Run(Countdown, "CSSButton_Click")
+        Tick(2)
+        Assert.Equal("00:00:01:98", Shown())
     End Sub
 
     <Fact>
