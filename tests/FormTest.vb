@@ -12,6 +12,13 @@ Public MustInherit Class FormTest
     Protected Shared ReadOnly Dir As String = Path.GetDirectoryName(GetType(NewClock).Assembly.Location)
 
     Protected Sub New()
+        ' An earlier test's forms may belong to another thread's My.Forms, and their timers,
+        ' which are no components of the form, would tick on in this test's message loops.
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            For Each field As FieldInfo In form.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                If field.FieldType Is GetType(Timer) Then CType(field.GetValue(form), Timer).Enabled = False
+            Next
+        Next
         My.Forms.NewClock = Nothing
         My.Forms.NewSettings = Nothing
         My.Forms.Stopwatch = Nothing
