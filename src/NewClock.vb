@@ -622,10 +622,10 @@ Public Class NewClock
     ''' </summary>
     Private Sub ExitMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
         If Alarm1Acti = 1 Or Alarm2Acti = 1 Or Alarm3Acti = 1 Or Alarm4Acti = 1 Then
-            Dim EARLIESTALARM_1 As Date
-            EARLIESTALARM_1 = EarliestAlarm.AddMinutes(-1)
-            EARLIESTALARM_1 = EARLIESTALARM_1.AddSeconds(33)
-            OpenNETCF.WindowsCE.Notification.Notify.RunAppAtTime(FullAppName, EARLIESTALARM_1)
+            Dim RelaunchTime As Date
+            RelaunchTime = EarliestAlarm.AddMinutes(-1)
+            RelaunchTime = RelaunchTime.AddSeconds(33)
+            OpenNETCF.WindowsCE.Notification.Notify.RunAppAtTime(FullAppName, RelaunchTime)
         End If
         NewClockTimer1.Enabled = False
         NewClockTimer1.Dispose()
@@ -879,20 +879,20 @@ Public Class NewClock
         Dim NewClockFont As String
         NewClockFont = "\Windows\fonts\Aftershock.ttf"
 
-        Dim NewClock As String
-        NewClock = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
+        Dim AppFolder As String
+        AppFolder = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         Dim NewClockRes As String
-        NewClockRes = NewClock & "\Resources\Aftershock.ttf"
+        NewClockRes = AppFolder & "\Resources\Aftershock.ttf"
 
         Dim NewClockFont2 As String
         NewClockFont2 = "\Windows\fonts\AftershockCond.ttf"
 
-        Dim NewClock2 As String
-        NewClock2 = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
+        Dim AppFolder2 As String
+        AppFolder2 = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         Dim NewClockRes2 As String
-        NewClockRes2 = NewClock2 & "\Resources\AftershockCond.ttf"
+        NewClockRes2 = AppFolder2 & "\Resources\AftershockCond.ttf"
         If Not File.Exists(NewClockFont) Or Not File.Exists(NewClockFont2) Then
             If File.Exists(NewClockRes) And File.Exists(NewClockRes2) Then
                 File.Copy(NewClockRes, NewClockFont, True)
