@@ -246,7 +246,7 @@ Public Class Stopwatch
         If LAPNUMBER > 1 Then
             ' Always inserts at index 0, putting the newest lap first. The first lap goes into an
             ' empty list with Add.
-            LapTimeBox1.Items.Insert((LAPNUMBER - LAPNUMBER) + 0, LAPDISPLAY)
+            LapTimeBox1.Items.Insert(0, LAPDISPLAY)
         Else
             LapTimeBox1.Items.Add(LAPDISPLAY)
         End If
